@@ -11,7 +11,7 @@ Public Class Form1Tests
         Return f
     End Function
 
-    ' Counts the black plot dots that the screen shows below the spring strip.
+    ' Counts the dark pixels, the plot's dots, that the screen shows below the spring strip.
     Private Shared Function DarkPixelsBelowSpring(f As Form1) As Integer
         Dim top As Integer = f.Controls("PictureBox1").Bottom
         Dim area As New Size(f.ClientSize.Width, f.ClientSize.Height - top)
