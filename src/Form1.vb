@@ -46,8 +46,8 @@ Public Class Form1
         Dim w As Double
         w = Math.Sqrt(k / m)
         spring = Math.PI / w
-        ' With w = 2, dt is 4π / 6000, about 0.0021 s.
-        dt = (2 * Math.PI * w) / 6000
+        ' With w = 2, dt is π / 6000, about 0.00052 s.
+        dt = (2 * Math.PI / w) / 6000
 
         OmegaBox.Text = Format(w, "##.##")
         PeriodTextBox.Text = Format(2 * Math.PI / w, "##.##")
@@ -168,6 +168,8 @@ Public Class Form1
             elapsed = elapsed + dt
             '-------------------------------------------------
         Loop
+        Gr.Dispose()
+        br.Dispose()
     End Sub
 
     '関数
@@ -202,6 +204,8 @@ Public Class Form1
         Gr.DrawLine(Pens.Blue, ox, oy, ox + CInt(L / 2), oy - 10)
 
         Gr.FillEllipse(br, ox + 5, oy - 15, 10, 10)
+        Gr.Dispose()
+        br.Dispose()
     End Sub
 
     '関数
@@ -212,6 +216,8 @@ Public Class Form1
         ' Graph is called with (h, L0, L0plusx, xr, Q, vr), so the dot lands 370 + 100 * position
         ' across and 160 + time * vr down.
         Gr.FillRectangle(br, xr + CInt(L0 + x * 100), y0 + CInt(t * tbairitu), 2, 2)
+        Gr.Dispose()
+        br.Dispose()
     End Sub
 
     'ストップボタンがクリックされたとき

@@ -38,6 +38,12 @@ Public Class Form1Tests
             Assert.Equal("3.14", f.Controls("PeriodTextBox").Text)
             Assert.True(DarkPixelsBelowSpring(f) > 0)
         End Using
+        ' A stiff spring still gets 6000 steps a period, so its five periods plot as a continuous
+        ' trace, not as a few scattered 2x2 dots.
+        Using f As Form1 = ShownWith(0.01D, 10D, 1D)
+            CType(f.Controls("StartButton"), Button).PerformClick()
+            Assert.True(DarkPixelsBelowSpring(f) > 1000)
+        End Using
     End Sub
 
     <Fact>
