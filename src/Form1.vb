@@ -175,7 +175,7 @@ Public Class Form1
     '関数
 
     'ばねの描画
-    Private Sub Spring(ByVal xr As Object, ByVal L0 As Object, ByVal x As Object, ByVal kanzan As Object)
+    Private Sub Spring(ByVal wallX As Object, ByVal L0 As Object, ByVal x As Object, ByVal kanzan As Object)
 
         Dim Gr As Graphics = PictureBox1.CreateGraphics()
         Dim br As New SolidBrush(Color.Black)
@@ -183,7 +183,7 @@ Public Class Form1
         Dim L, i As Integer 'Lはコイルの間隙
         Dim ox, oy As Integer  '座標
         PictureBox1.Refresh()
-        Gr.DrawLine(Pens.Black, xr, 0, xr, 100)
+        Gr.DrawLine(Pens.Black, wallX, 0, wallX, 100)
         '長さを決定するため比例計算
         L = (L0 + x * kanzan) / 21
         For i = 0 To 20
@@ -191,7 +191,7 @@ Public Class Form1
         Next
         oy = 40
         '座標決定
-        ox = xr + CInt(x)
+        ox = wallX + CInt(x)
         'バネの描画
         Gr.DrawLine(Pens.Blue, ox, oy - 10, ox + CInt(L / 2), oy)
         ox = ox + CInt(L / 2)
@@ -210,12 +210,12 @@ Public Class Form1
 
     '関数
     'グラフのポイントの描画
-    Private Sub Graph(ByVal L0 As Object, ByVal xr As Object, ByVal y0 As Object, ByVal x As Object, ByVal t As Object, ByVal tbairitu As Object)
+    Private Sub Graph(ByVal L0 As Object, ByVal wallX As Object, ByVal y0 As Object, ByVal x As Object, ByVal t As Object, ByVal tbairitu As Object)
         Dim Gr As Graphics = Me.CreateGraphics()
         Dim br As New SolidBrush(Color.Black)
         ' Graph is called with (h, L0, L0plusx, xr, Q, vr), so the dot lands 370 + 100 * position
         ' across and 160 + time * vr down.
-        Gr.FillRectangle(br, xr + CInt(L0 + x * 100), y0 + CInt(t * tbairitu), 2, 2)
+        Gr.FillRectangle(br, wallX + CInt(L0 + x * 100), y0 + CInt(t * tbairitu), 2, 2)
         Gr.Dispose()
         br.Dispose()
     End Sub
