@@ -40,8 +40,8 @@ Public Class Form1
         Dim v As Double = Val(InitialVelocityUpDown.Text)    '初速度
         '-------------------------------------------------
 
-        Dim a, y, t, xr, Q As Double
-        Q = 0 : y = 0
+        Dim a, y, velocity, xr, time As Double
+        time = 0 : y = 0
 
         Dim w As Double
         w = Math.Sqrt(k / m)
@@ -52,8 +52,7 @@ Public Class Form1
         OmegaBox.Text = Format(w, "##.##")
         PeriodTextBox.Text = Format(2 * Math.PI / w, "##.##")
 
-        ' t holds the velocity, not time; Q is the simulated time.
-        t = v : xr = x
+        velocity = v : xr = x
         Dim MaxX As Double
         Dim vr As Double        'グラフ表示での1Cycle:周期の値
         Dim sw As Integer
@@ -128,16 +127,16 @@ Public Class Form1
 
         ' Because vr = 250 / (10 * spring), the plot reaches 250 px after ten half periods. With w
         ' = 2, spring is about 1.57 s and the run stops after about 15.7 s.
-        Do While L0plusx + Q * vr < t_end
+        Do While L0plusx + time * vr < t_end
             a = (-w * w * xr) + (direct * dc0 * gp) '加速度
-            ' Only the first step has Q = 0. Moving the velocity by half a step there staggers
+            ' Only the first step has time = 0. Moving the velocity by half a step there staggers
             ' velocity and position by half a step, as in a leapfrog scheme.
-            If Q = 0 Then
-                t = t + a * (dt / 2)                '速度
+            If time = 0 Then
+                velocity = velocity + a * (dt / 2)  '速度
             Else
-                t = t + a * dt
+                velocity = velocity + a * dt
             End If
-            xr = xr + t * dt                                                          '座標
+            xr = xr + velocity * dt                                                   '座標
             ' Friction on the next step opposes this step's movement, and no movement gives no
             ' friction.
             d = xr - MaxX
@@ -150,7 +149,7 @@ Public Class Form1
                     direct = 1
             End Select
             MaxX = xr '各dt毎にMaxXを上書き
-            If (sw = 0 And Math.Abs(t) < 0.1) Then
+            If (sw = 0 And Math.Abs(velocity) < 0.1) Then
                 sw = 1
                 elapsed = 0
             End If
@@ -158,13 +157,13 @@ Public Class Form1
                 elapsed = 0
             End If
             '上下限速度でloopを終了
-            If Math.Abs(t) < 0.1 AndAlso Math.Abs(xr) <= c0 * m * gp / k Then Exit Do
+            If Math.Abs(velocity) < 0.1 AndAlso Math.Abs(xr) <= c0 * m * gp / k Then Exit Do
             '-------------------------------------------------
             'ばねの描画
             Me.Spring(L0, h, xr, tbairitu)
             'グラフ表示
-            Graph(h, L0, L0plusx, xr, Q, vr)
-            Q = Q + dt
+            Graph(h, L0, L0plusx, xr, time, vr)
+            time = time + dt
             elapsed = elapsed + dt
             '-------------------------------------------------
         Loop
@@ -213,7 +212,7 @@ Public Class Form1
     Private Sub Graph(ByVal L0 As Object, ByVal wallX As Object, ByVal y0 As Object, ByVal x As Object, ByVal t As Object, ByVal tbairitu As Object)
         Dim Gr As Graphics = Me.CreateGraphics()
         Dim br As New SolidBrush(Color.Black)
-        ' Graph is called with (h, L0, L0plusx, xr, Q, vr), so the dot lands 370 + 100 * position
+        ' Graph is called with (h, L0, L0plusx, xr, time, vr), so the dot lands 370 + 100 * position
         ' across and 160 + time * vr down.
         Gr.FillRectangle(br, wallX + CInt(L0 + x * 100), y0 + CInt(t * tbairitu), 2, 2)
         Gr.Dispose()
