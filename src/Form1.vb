@@ -21,7 +21,7 @@ Public Class Form1
         Dim br As New SolidBrush(Color.Black)
 
         Dim gp As Double = 9.8
-        Dim spring As Double
+        Dim halfPeriod As Double
         Dim dt As Double    'タイムステップ
 
         '- - - - - - - - - - - - - - - - - - - - - - - - - - - - - - - - - - - - - - - - - - - - - - - - - - - - - -
@@ -45,7 +45,7 @@ Public Class Form1
 
         Dim w As Double
         w = Math.Sqrt(k / m)
-        spring = Math.PI / w
+        halfPeriod = Math.PI / w
         ' With w = 2, dt is π / 6000, about 0.00052 s.
         dt = (2 * Math.PI / w) / 6000
 
@@ -60,7 +60,7 @@ Public Class Form1
         Dim xa As Double = x   '初期位置を記録
 
         MaxX = xr
-        vr = 250 / (10 * spring)
+        vr = 250 / (10 * halfPeriod)
 
         sw = 0
         t_start = 370
@@ -125,8 +125,8 @@ Public Class Form1
                 End Select
         End Select
 
-        ' Because vr = 250 / (10 * spring), the plot reaches 250 px after ten half periods. With w
-        ' = 2, spring is about 1.57 s and the run stops after about 15.7 s.
+        ' Because vr = 250 / (10 * halfPeriod), the plot reaches 250 px after ten half periods. With
+        ' w = 2, halfPeriod is about 1.57 s and the run stops after about 15.7 s.
         Do While L0plusx + time * vr < t_end
             a = (-w * w * xr) + (direct * dc0 * gp) '加速度
             ' Only the first step has time = 0. Moving the velocity by half a step there staggers
@@ -153,7 +153,7 @@ Public Class Form1
                 sw = 1
                 elapsed = 0
             End If
-            If elapsed > spring Then    'グラフ目盛り倍率用
+            If elapsed > halfPeriod Then    'グラフ目盛り倍率用
                 elapsed = 0
             End If
             '上下限速度でloopを終了
