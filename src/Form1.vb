@@ -53,13 +53,13 @@ Public Class Form1
         PeriodTextBox.Text = Format(2 * Math.PI / w, "##.##")
 
         velocity = v : xr = x
-        Dim MaxX As Double
+        Dim lastX As Double
         Dim vr As Double        'グラフ表示での1Cycle:周期の値
         Dim sw As Integer
         Dim t_start, t_end, L0plusx As Integer
         Dim xa As Double = x   '初期位置を記録
 
-        MaxX = xr
+        lastX = xr
         vr = 250 / (10 * halfPeriod)
 
         sw = 0
@@ -139,7 +139,7 @@ Public Class Form1
             xr = xr + velocity * dt                                                   '座標
             ' Friction on the next step opposes this step's movement, and no movement gives no
             ' friction.
-            d = xr - MaxX
+            d = xr - lastX
             Select Case d
                 Case Is > 0
                     direct = -1
@@ -148,7 +148,7 @@ Public Class Form1
                 Case Is < 0
                     direct = 1
             End Select
-            MaxX = xr '各dt毎にMaxXを上書き
+            lastX = xr '各dt毎にlastXを上書き
             If (sw = 0 And Math.Abs(velocity) < 0.1) Then
                 sw = 1
                 elapsed = 0
