@@ -26,9 +26,9 @@ Public Class Form1
 
         '- - - - - - - - - - - - - - - - - - - - - - - - - - - - - - - - - - - - - - - - - - - - - - - - - - - - - -
         Dim h As Double = 2.5 '物体のサイズはh*h(一辺hの立法体)
-        Dim tbairitu As Integer = 100    '　タイムステップに対する時間の表示倍率
+        Dim kanzan As Integer = 100    '　長さ(m)から表示(px)への換算
         ' This converts the block size to pixels: 2.5 * 100 = 250, so L0 = 370 - 250 = 120.
-        h = h * tbairitu
+        h = h * kanzan
         '- - - - - - - - - - - - - - - - - - - - - - - - - - - - - - - - - - - - - - - - - - - - - - - - - - - - - -
 
         '初期値を入力 m質量 kばね定数　c0最大静止摩擦係数　dc0運動摩擦係数　v速度 x位置座標
@@ -160,7 +160,7 @@ Public Class Form1
             If Math.Abs(velocity) < 0.1 AndAlso Math.Abs(xr) <= c0 * m * gp / k Then Exit Do
             '-------------------------------------------------
             'ばねの描画
-            Me.Spring(L0, h, xr, tbairitu)
+            Me.Spring(L0, h, xr, kanzan)
             'グラフ表示
             Graph(h, L0, L0plusx, xr, time, vr)
             time = time + dt
