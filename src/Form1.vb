@@ -78,7 +78,7 @@ Public Class Form1
         Gr.DrawLine(Pens.BlueViolet, L0 + CInt(h), L0plusx - 5, L0 + CInt(h), L0plusx)
 
         'Mass単位の物体の描画
-        Gr.DrawLine(Pens.Orange, L0 + CInt(h + x * 100), L0plusx - 5, L0 + CInt(h + x * 100), L0plusx)
+        Gr.DrawLine(Pens.Orange, L0 + CInt(h + x * kanzan), L0plusx - 5, L0 + CInt(h + x * kanzan), L0plusx)
 
         '-------------------------------------------------
         'x目盛り線表示
@@ -87,11 +87,11 @@ Public Class Form1
         ' Red lines mark ±c0·m·g/k at 100 px per metre, the band where static friction can hold
         ' the mass. Green lines mark the same band for kinetic friction. With c0 = 0.1, m = 1 and
         ' k = 10, the band is ±0.098 m, about 10 px.
-        Gr.DrawLine(Pens.Red, t_start - CInt(100 * c0 * m * gp / k), L0plusx, t_start - CInt(100 * c0 * m * gp / k), t_end)
-        Gr.DrawLine(Pens.Red, t_start + CInt(100 * c0 * m * gp / k), L0plusx, t_start + CInt(100 * c0 * m * gp / k), t_end)
+        Gr.DrawLine(Pens.Red, t_start - CInt(kanzan * c0 * m * gp / k), L0plusx, t_start - CInt(kanzan * c0 * m * gp / k), t_end)
+        Gr.DrawLine(Pens.Red, t_start + CInt(kanzan * c0 * m * gp / k), L0plusx, t_start + CInt(kanzan * c0 * m * gp / k), t_end)
 
-        Gr.DrawLine(Pens.Green, t_start - CInt(100 * dc0 * m * gp / k), L0plusx, t_start - CInt(100 * dc0 * m * gp / k), t_end)
-        Gr.DrawLine(Pens.Green, t_start + CInt(100 * dc0 * m * gp / k), L0plusx, t_start + CInt(100 * dc0 * m * gp / k), t_end)
+        Gr.DrawLine(Pens.Green, t_start - CInt(kanzan * dc0 * m * gp / k), L0plusx, t_start - CInt(kanzan * dc0 * m * gp / k), t_end)
+        Gr.DrawLine(Pens.Green, t_start + CInt(kanzan * dc0 * m * gp / k), L0plusx, t_start + CInt(kanzan * dc0 * m * gp / k), t_end)
         '-------------------------------------------------
 
         '--------------------------------------------------------------------------------------------------------------------
