@@ -16,9 +16,8 @@ Public Class Form1
         Dim direct As Integer   '運動の方向
         Dim elapsed As Double
         '変数代入 m:質量，v:初速度，gp:重力加速度，dt:タイムステップ
-        '@Gr:Graphicsオブジェクト,br：色オブジェクト
+        '@Gr:Graphicsオブジェクト
         Dim Gr As Graphics = Me.CreateGraphics()
-        Dim br As New SolidBrush(Color.Black)
 
         Dim gp As Double = 9.8
         Dim halfPeriod As Double
@@ -40,8 +39,8 @@ Public Class Form1
         Dim v As Double = Val(InitialVelocityUpDown.Text)    '初速度
         '-------------------------------------------------
 
-        Dim a, y, velocity, xr, time As Double
-        time = 0 : y = 0
+        Dim a, velocity, xr, time As Double
+        time = 0
 
         Dim w As Double
         w = Math.Sqrt(k / m)
@@ -57,7 +56,6 @@ Public Class Form1
         Dim vr As Double        'グラフ表示での1Cycle:周期の値
         Dim sw As Integer
         Dim t_start, t_end, L0plusx As Integer
-        Dim xa As Double = x   '初期位置を記録
 
         lastX = xr
         vr = 250 / (10 * halfPeriod)
@@ -168,7 +166,6 @@ Public Class Form1
             '-------------------------------------------------
         Loop
         Gr.Dispose()
-        br.Dispose()
     End Sub
 
     '関数
