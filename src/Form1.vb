@@ -53,12 +53,12 @@ Public Class Form1
 
         velocity = v : xr = x
         Dim lastX As Double
-        Dim vr As Double        'グラフ表示での1Cycle:周期の値
+        Dim tbairitu As Double  'グラフ表示での時間の倍率(px/s)
         Dim sw As Integer
         Dim t_start, t_end, L0plusx As Integer
 
         lastX = xr
-        vr = 250 / (10 * halfPeriod)
+        tbairitu = 250 / (10 * halfPeriod)
 
         sw = 0
         t_start = 370
@@ -123,9 +123,9 @@ Public Class Form1
                 End Select
         End Select
 
-        ' Because vr = 250 / (10 * halfPeriod), the plot reaches 250 px after ten half periods. With
-        ' w = 2, halfPeriod is about 1.57 s and the run stops after about 15.7 s.
-        Do While L0plusx + time * vr < t_end
+        ' Because tbairitu = 250 / (10 * halfPeriod), the plot reaches 250 px after ten half
+        ' periods. With w = 2, halfPeriod is about 1.57 s and the run stops after about 15.7 s.
+        Do While L0plusx + time * tbairitu < t_end
             a = (-w * w * xr) + (direct * dc0 * gp) '加速度
             ' Only the first step has time = 0. Moving the velocity by half a step there staggers
             ' velocity and position by half a step, as in a leapfrog scheme.
@@ -160,7 +160,7 @@ Public Class Form1
             'ばねの描画
             Me.Spring(L0, h, xr, kanzan)
             'グラフ表示
-            Graph(h, L0, L0plusx, xr, time, vr)
+            Graph(h, L0, L0plusx, xr, time, tbairitu)
             time = time + dt
             elapsed = elapsed + dt
             '-------------------------------------------------
@@ -209,8 +209,8 @@ Public Class Form1
     Private Sub Graph(ByVal L0 As Object, ByVal wallX As Object, ByVal y0 As Object, ByVal x As Object, ByVal t As Object, ByVal tbairitu As Object)
         Dim Gr As Graphics = Me.CreateGraphics()
         Dim br As New SolidBrush(Color.Black)
-        ' Graph is called with (h, L0, L0plusx, xr, time, vr), so the dot lands 370 + 100 * position
-        ' across and 160 + time * vr down.
+        ' Graph is called with (h, L0, L0plusx, xr, time, tbairitu), so the dot lands 370 + 100 *
+        ' position across and 160 + time * tbairitu down.
         Gr.FillRectangle(br, wallX + CInt(L0 + x * 100), y0 + CInt(t * tbairitu), 2, 2)
         Gr.Dispose()
         br.Dispose()
